@@ -6,9 +6,10 @@ Public Class Chatadmin
 
             Dim request As New WebClient
             request.Credentials = New NetworkCredential("FTP_USER_PLACEHOLDER", "FTP_PASSWORD_PLACEHOLDER")
-            RichTextBox1.Text = request.DownloadString("ftp://FTP_USER_PLACEHOLDER@ftpupload.net/htdocs/chat/safelychat/guvenlichat/chat.txt")
+            RichTextBox1.Text = request.DownloadString("ftp://FTP_USER_PLACEHOLDER@" & Sunucu & "/htdocs/chat/safelychat/guvenlichat/chat.txt")
         Catch ex As Exception
         End Try
+        Timer1.Start()
     End Sub
 
     Private Sub BunifuFlatButton1_Click(sender As Object, e As EventArgs) Handles BunifuFlatButton1.Click
@@ -16,7 +17,7 @@ Public Class Chatadmin
             Try
                 Dim request As New WebClient
                 request.Credentials = New NetworkCredential("FTP_USER_PLACEHOLDER", "FTP_PASSWORD_PLACEHOLDER")
-                request.UploadString("ftp://FTP_USER_PLACEHOLDER@ftpupload.net/htdocs/chat/safelychat/guvenlichat/chat.txt", vbNewLine)
+                request.UploadString("ftp://FTP_USER_PLACEHOLDER@" & Sunucu & "/htdocs/chat/safelychat/guvenlichat/chat.txt", vbNewLine)
             Catch ex As Exception
             End Try
         End If
@@ -27,7 +28,7 @@ Public Class Chatadmin
             Try
                 Dim request As New WebClient
                 request.Credentials = New NetworkCredential("FTP_USER_PLACEHOLDER", "FTP_PASSWORD_PLACEHOLDER")
-                request.UploadString("ftp://FTP_USER_PLACEHOLDER@ftpupload.net/htdocs/chat/safelychat/guvenlichat/sustur.txt", "1" & vbNewLine)
+                request.UploadString("ftp://FTP_USER_PLACEHOLDER@" & Sunucu & "/htdocs/chat/safelychat/guvenlichat/sustur.txt", "1" & vbNewLine)
             Catch ex As Exception
             End Try
         End If
@@ -35,7 +36,7 @@ Public Class Chatadmin
             Try
                 Dim request As New WebClient
                 request.Credentials = New NetworkCredential("FTP_USER_PLACEHOLDER", "FTP_PASSWORD_PLACEHOLDER")
-                request.UploadString("ftp://FTP_USER_PLACEHOLDER@ftpupload.net/htdocs/chat/safelychat/guvenlichat/sustur.txt", "2" & vbNewLine)
+                request.UploadString("ftp://FTP_USER_PLACEHOLDER@" & Sunucu & "/htdocs/chat/safelychat/guvenlichat/sustur.txt", "2" & vbNewLine)
             Catch ex As Exception
             End Try
         End If
@@ -50,7 +51,7 @@ Public Class Chatadmin
         Try
             Dim request As New WebClient
             request.Credentials = New NetworkCredential("FTP_USER_PLACEHOLDER", "FTP_PASSWORD_PLACEHOLDER")
-            request.UploadString("ftp://FTP_USER_PLACEHOLDER@ftpupload.net/htdocs/chat/safelychat/guvenlichat/chat.txt", RichTextBox1.Text & "{[/GCHAT ADMIN]}" & username & " : " & BunifuMaterialTextbox1.Text & vbNewLine)
+            request.UploadString("ftp://FTP_USER_PLACEHOLDER@" & Sunucu & "/htdocs/chat/safelychat/guvenlichat/chat.txt", RichTextBox1.Text & "{[/GCHAT ADMIN]}" & username & " : " & BunifuMaterialTextbox1.Text & vbNewLine)
         Catch ex As Exception
         End Try
     End Sub
@@ -59,7 +60,7 @@ Public Class Chatadmin
         Try
             Dim request As New WebClient
             request.Credentials = New NetworkCredential("FTP_USER_PLACEHOLDER", "FTP_PASSWORD_PLACEHOLDER")
-            RichTextBox1.Text = request.DownloadString("ftp://FTP_USER_PLACEHOLDER@ftpupload.net/htdocs/chat/safelychat/guvenlichat/chat.txt")
+            RichTextBox1.Text = request.DownloadString("ftp://FTP_USER_PLACEHOLDER@" & Sunucu & "/htdocs/chat/safelychat/guvenlichat/chat.txt")
         Catch ex As Exception
         End Try
     End Sub

@@ -22,9 +22,9 @@ Public Class kuladisif
         Try
             Dim webClient As New System.Net.WebClient()
             webClient.Credentials = New NetworkCredential("YOUR_FTP_USER", "YOUR_FTP_PASSWORD")
-            webClient.UploadString("ftp://YOUR_FTP_USER@ftpupload.net/htdocs/chat/safelychat/guvenlichat/kullanici/" + BunifuTextbox4.text + BunifuTextbox3.text + ".txt", RichTextBox1.Text + BunifuTextbox4.text + BunifuTextbox3.text + vbCrLf)
-            webClient.UploadString("ftp://YOUR_FTP_USER@ftpupload.net/htdocs/chat/safelychat/guvenlichat/kullanici/kullanicibilgi.txt", RichTextBox1.Text + BunifuTextbox4.text + BunifuTextbox3.text + vbCrLf)
-            webClient.UploadString("ftp://YOUR_FTP_USER@ftpupload.net/htdocs/chat/safelychat/guvenlichat/kullanici/isim/" + BunifuTextbox4.text + ".txt", RichTextBox2.Text + BunifuTextbox4.text + vbCrLf)
+            webClient.UploadString("ftp://YOUR_FTP_USER@" + Sunucu + "/htdocs/chat/safelychat/guvenlichat/kullanici/" + BunifuTextbox4.text + BunifuTextbox3.text + ".txt", RichTextBox1.Text + BunifuTextbox4.text + BunifuTextbox3.text + vbCrLf)
+            webClient.UploadString("ftp://YOUR_FTP_USER@" + Sunucu + "/htdocs/chat/safelychat/guvenlichat/kullanici/kullanicibilgi.txt", RichTextBox1.Text + BunifuTextbox4.text + BunifuTextbox3.text + vbCrLf)
+            webClient.UploadString("ftp://YOUR_FTP_USER@" + Sunucu + "/htdocs/chat/safelychat/guvenlichat/kullanici/isim/" + BunifuTextbox4.text + ".txt", RichTextBox2.Text + BunifuTextbox4.text + vbCrLf)
             Label7.Visible = True
         Catch ex As Exception
             Label8.Visible = True
@@ -50,7 +50,7 @@ Public Class kuladisif
         Try
             Dim webClient As New System.Net.WebClient()
             webClient.Credentials = New NetworkCredential("YOUR_FTP_USER", "YOUR_FTP_PASSWORD")
-            RichTextBox1.Text = (webClient.DownloadString("ftp://YOUR_FTP_USER@ftpupload.net/htdocs/chat/safelychat/guvenlichat/kullanici/" + BunifuTextbox1.text + BunifuTextbox2.text + ".txt"))
+            RichTextBox1.Text = (webClient.DownloadString("ftp://YOUR_FTP_USER@" + Sunucu + "/htdocs/chat/safelychat/guvenlichat/kullanici/" + BunifuTextbox1.text + BunifuTextbox2.text + ".txt"))
             chat.Show()
             Me.Hide()
         Catch ex As Exception
@@ -65,7 +65,7 @@ Public Class kuladisif
 
             Dim webClient As New System.Net.WebClient()
             webClient.Credentials = New NetworkCredential("YOUR_FTP_USER", "YOUR_FTP_PASSWORD")
-            webClient.UploadString("ftp://YOUR_FTP_USER@ftpupload.net/htdocs/chat/safelychat/guvenlichat/kullanici/isim/kaydolanlar.txt", vbLf + kadi + vbCrLf)
+            webClient.UploadString("ftp://YOUR_FTP_USER@" + Sunucu + "/htdocs/chat/safelychat/guvenlichat/kullanici/isim/kaydolanlar.txt", WebRequestMethods.Ftp.AppendFile, vbLf + kadi + vbCrLf)
         Catch ex As Exception
             Label8.Visible = True
         End Try

@@ -5,7 +5,7 @@ Public Class sohbetmenu
         Try
             Dim reader1 As New System.Net.WebClient()
             reader1.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
-            Me.kullanicibox.Text = reader1.DownloadString("ftp://FTP_USERNAME@ftpupload.net/htdocs/chat/safelychat/guvenlichat/kullanici/isim/")
+            Me.kullanicibox.Text = reader1.DownloadString("ftp://FTP_USERNAME@" + Sunucu + "/htdocs/chat/safelychat/guvenlichat/kullanici/isim/kaydolanlar.txt")
         Catch ex As Exception
             Label7.Text = "kullanıcı yok"
         End Try
@@ -13,12 +13,14 @@ Public Class sohbetmenu
         Try
             Dim reader As New System.Net.WebClient()
             reader.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
-            Me.chatbox.Text = reader.DownloadString("ftp://FTP_USERNAME@ftpupload.net/htdocs/chat/safelychat/guvenlichat/chat.txt")
+            Me.chatbox.Text = reader.DownloadString("ftp://FTP_USERNAME@" + Sunucu + "/htdocs/chat/safelychat/guvenlichat/chat.txt")
         Catch ex As Exception
             Label8.Visible = True
         End Try
+        Timer1.Start()
         Timer7.Start()
         Timer8.Start()
+        Timer9.Start()
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
@@ -26,7 +28,7 @@ Public Class sohbetmenu
         Try
             Dim reader1 As New System.Net.WebClient()
             reader1.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
-            Me.kullanicibox.Text = reader1.DownloadString("ftp://FTP_USERNAME@ftpupload.net/htdocs/chat/safelychat/guvenlichat/kullanici/isim/")
+            Me.kullanicibox.Text = reader1.DownloadString("ftp://FTP_USERNAME@" + Sunucu + "/htdocs/chat/safelychat/guvenlichat/kullanici/isim/kaydolanlar.txt")
         Catch ex As Exception
             Label7.Text = "kullanıcı yok"
         End Try
@@ -45,7 +47,7 @@ Public Class sohbetmenu
             Try
                 Dim sendtext As New System.Net.WebClient()
                 sendtext.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
-                sendtext.UploadString("ftp://FTP_USERNAME@ftpupload.net/htdocs/chat/safelychat/guvenlichat/chat.txt", chatbox.Text + "(GChat Kullanıcı)" + kullanici + " : " + BunifuMaterialTextbox1.Text + vbNewLine)
+                sendtext.UploadString("ftp://FTP_USERNAME@" + Sunucu + "/htdocs/chat/safelychat/guvenlichat/chat.txt", chatbox.Text + "(GChat Kullanıcı)" + kullanici + " : " + BunifuMaterialTextbox1.Text + vbNewLine)
             Catch ex As Exception
                 Label8.Visible = True
             End Try
@@ -103,7 +105,7 @@ Public Class sohbetmenu
         Try
             Dim reader As New System.Net.WebClient()
             reader.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
-            Me.chatbox.Text = reader.DownloadString("ftp://FTP_USERNAME@ftpupload.net/htdocs/chat/safelychat/guvenlichat/chat.txt")
+            Me.chatbox.Text = reader.DownloadString("ftp://FTP_USERNAME@" + Sunucu + "/htdocs/chat/safelychat/guvenlichat/chat.txt")
         Catch ex As Exception
             Label8.Visible = True
         End Try
@@ -115,7 +117,7 @@ Public Class sohbetmenu
     End Sub
 
     Private Sub Timer8_Tick(sender As Object, e As EventArgs) Handles Timer8.Tick
-        If RichTextBox3.Text = "1" Then
+        If RichTextBox3.Text.Trim() = "1" Then
             BunifuMaterialTextbox1.Text = "Chat Susturuldu"
             gonderbuton.Visible = False
         Else
@@ -126,7 +128,8 @@ Public Class sohbetmenu
 
     Private Sub Timer9_Tick(sender As Object, e As EventArgs) Handles Timer9.Tick
         Dim reader1 As New System.Net.WebClient()
-        Me.RichTextBox3.Text = reader1.DownloadString("ftp://FTP_USERNAME@ftpupload.net/htdocs/chat/safelychat/guvenlichat/sustur.txt")
+        reader1.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
+        Me.RichTextBox3.Text = reader1.DownloadString("ftp://FTP_USERNAME@" + Sunucu + "/htdocs/chat/safelychat/guvenlichat/sustur.txt")
 
     End Sub
 
@@ -140,7 +143,7 @@ Public Class sohbetmenu
             Try
                 Dim sendtext As New System.Net.WebClient()
                 sendtext.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
-                sendtext.UploadString("ftp://FTP_USERNAME@ftpupload.net/htdocs/chat/safelychat/guvenlichat/chat.txt", chatbox.Text + "(GChat Kullanıcı)" + kullanici + " : " + BunifuMaterialTextbox1.Text + vbNewLine)
+                sendtext.UploadString("ftp://FTP_USERNAME@" + Sunucu + "/htdocs/chat/safelychat/guvenlichat/chat.txt", chatbox.Text + "(GChat Kullanıcı)" + kullanici + " : " + BunifuMaterialTextbox1.Text + vbNewLine)
             Catch ex As Exception
                 Label8.Visible = True
             End Try

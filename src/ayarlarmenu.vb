@@ -1,0 +1,2 @@
+Public Class ayarlarmenu
+End Class

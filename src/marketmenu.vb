@@ -1,0 +1,2 @@
+Public Class marketmenu
+End Class
