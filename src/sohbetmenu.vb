@@ -127,9 +127,13 @@ Public Class sohbetmenu
     End Sub
 
     Private Sub Timer9_Tick(sender As Object, e As EventArgs) Handles Timer9.Tick
-        Dim reader1 As New System.Net.WebClient()
-        reader1.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
-        Me.RichTextBox3.Text = reader1.DownloadString("ftp://FTP_USERNAME@" + Sunucu + "/htdocs/chat/safelychat/guvenlichat/sustur.txt")
+        Try
+            Dim reader1 As New System.Net.WebClient()
+            reader1.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
+            Me.RichTextBox3.Text = reader1.DownloadString("ftp://FTP_USERNAME@" + Sunucu + "/htdocs/chat/safelychat/guvenlichat/sustur.txt")
+        Catch ex As Exception
+            Label8.Visible = True
+        End Try
 
     End Sub
 

@@ -32,6 +32,16 @@ Public Class KayitGirisTestleri
     End Sub
 
     <Test>
+    Public Sub Ayarlar_GirenKullanicininAdiniGosterir()
+        Kaydol("elif", "sifre5")
+        GirisYap("elif", "sifre5")
+        Tikla(Formlar.chat.ıconPictureBox2)
+
+        Dim ayarlar = Formlar.chat.Anamenuparca.Controls.OfType(Of ayarlarmenu).Single()
+        Assert.That(ayarlar.Label11.Text, [Is].EqualTo("elif"))
+    End Sub
+
+    <Test>
     Public Sub Giris_YanlisSifredeBasarisizYazar()
         Kaydol("zeynep", "sifre4")
         GirisYap("zeynep", "yanlis")

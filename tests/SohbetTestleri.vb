@@ -65,6 +65,9 @@ Public Class SohbetTestleri
         Tikla(sayfa.gonderbuton)
 
         Assert.That(sayfa.Label8.Visible, [Is].True)
+        ' Timer9 reads sustur.txt every 6 s; its next tick must not end the program.
+        Bekle(Function() False, 7)
+        Assert.That(sayfa.Label8.Visible, [Is].True)
     End Sub
 
     <Test>
