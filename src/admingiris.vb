@@ -10,9 +10,10 @@ Public Class admingiris
     ''' <summary>
     ''' Each stage stops its own timer and starts the next, so each message appears once and in
     ''' order. A correct key reaches the panel after 5000+5000+2000+6000+2000 ms = 20 s.
+    ''' The program holds only the key's SHA-256 hash (Base64), so the key can't be read from it.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        If GunaLineTextBox1.Text = "145s78f1xg578UTKscv15gf5s4fv13dat7s5cvhgkrd8c87g1da" Then
+        If Convert.ToBase64String(System.Security.Cryptography.SHA256.Create().ComputeHash(System.Text.Encoding.UTF8.GetBytes(GunaLineTextBox1.Text))) = "Qy+AhVU/5uEnh4lSYOZG5M5pXJ8V8l/tm4PkuVlN6+k=" Then
             TextBox1.Text = ("Loading GUI")
             Timer2.Start()
             Timer1.Stop()

@@ -32,9 +32,9 @@ Public Class chat
     End Sub
 
     Private Sub Ayarlar_Click(sender As Object, e As EventArgs) Handles ayarlar.Click
-        market.IconColor = Color.Gainsboro
-        ayarlar.IconColor = Color.FromArgb(41, 197, 102)
-        sohbet.IconColor = Color.Gainsboro
+        market.IconColor = Color.FromArgb(41, 197, 102)
+        ayarlar.IconColor = Color.Gainsboro
+        sohbet.IconColor = Color.FromArgb(41, 197, 102)
 
         OpenChildForm(New ayarlarmenu())
     End Sub
@@ -48,7 +48,7 @@ Public Class chat
     End Sub
 
     Private Sub Sohbet_Click(sender As Object, e As EventArgs)
-        market.IconColor = Color.Gainsboro
+        market.IconColor = Color.FromArgb(41, 197, 102)
         ayarlar.IconColor = Color.FromArgb(41, 197, 102)
         sohbet.IconColor = Color.Gainsboro
 

@@ -19,6 +19,7 @@ Public Class Chatadmin
                 request.Credentials = New NetworkCredential("FTP_USER_PLACEHOLDER", "FTP_PASSWORD_PLACEHOLDER")
                 request.UploadString("ftp://FTP_USER_PLACEHOLDER@" & Sunucu & "/htdocs/chat/safelychat/guvenlichat/chat.txt", vbNewLine)
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End If
         If TextBox1.Text = "/adminkonus" Then
@@ -30,6 +31,7 @@ Public Class Chatadmin
                 request.Credentials = New NetworkCredential("FTP_USER_PLACEHOLDER", "FTP_PASSWORD_PLACEHOLDER")
                 request.UploadString("ftp://FTP_USER_PLACEHOLDER@" & Sunucu & "/htdocs/chat/safelychat/guvenlichat/sustur.txt", "1" & vbNewLine)
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End If
         If TextBox1.Text = "/susturac" Then
@@ -38,6 +40,7 @@ Public Class Chatadmin
                 request.Credentials = New NetworkCredential("FTP_USER_PLACEHOLDER", "FTP_PASSWORD_PLACEHOLDER")
                 request.UploadString("ftp://FTP_USER_PLACEHOLDER@" & Sunucu & "/htdocs/chat/safelychat/guvenlichat/sustur.txt", "2" & vbNewLine)
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
@@ -53,6 +56,7 @@ Public Class Chatadmin
             request.Credentials = New NetworkCredential("FTP_USER_PLACEHOLDER", "FTP_PASSWORD_PLACEHOLDER")
             request.UploadString("ftp://FTP_USER_PLACEHOLDER@" & Sunucu & "/htdocs/chat/safelychat/guvenlichat/chat.txt", RichTextBox1.Text & "{[/GCHAT ADMIN]}" & username & " : " & BunifuMaterialTextbox1.Text & vbNewLine)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -120,7 +120,7 @@ Public Class sohbetmenu
         If RichTextBox3.Text.Trim() = "1" Then
             BunifuMaterialTextbox1.Text = "Chat Susturuldu"
             gonderbuton.Visible = False
-        Else
+        ElseIf BunifuMaterialTextbox1.Enabled Then
             gonderbuton.Visible = True
         End If
 
@@ -139,7 +139,9 @@ Public Class sohbetmenu
 
     Private Sub gonderbuton_KeyDown(sender As Object, e As KeyEventArgs) Handles gonderbuton.KeyDown
 
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso BunifuMaterialTextbox1.Text = "" Then
+            Label9.Visible = True
+        ElseIf e.KeyCode = Keys.Enter Then
             BunifuMaterialTextbox1.Enabled = False
             Label9.Visible = False
             Timer2.Start()

@@ -50,6 +50,10 @@ Public Class AdminTestleri
         Assert.That(mesajlar.Count, [Is].EqualTo(4))
         Assert.That(mesajlar.Last(), Does.Contain("Succesfuly Login"))
         Assert.That(pencere.Visible Or Formlar.kuladisif.Visible, [Is].False)
+
+        ' The built program must not hold the key, neither as a UTF-16 literal nor as plain bytes.
+        Dim program = File.ReadAllText(GetType(admingiris).Assembly.Location, Text.Encoding.GetEncoding(28591))
+        Assert.That(program.Contains(String.Join(vbNullChar, Anahtar.ToCharArray())) Or program.Contains(Anahtar), [Is].False)
     End Sub
 
     <Test>

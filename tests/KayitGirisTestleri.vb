@@ -39,6 +39,12 @@ Public Class KayitGirisTestleri
 
         Dim ayarlar = Formlar.chat.Anamenuparca.Controls.OfType(Of ayarlarmenu).Single()
         Assert.That(ayarlar.Label11.Text, [Is].EqualTo("elif"))
+
+        ' The ayarlar icon turns Gainsboro and the other two go back to the accent green.
+        Dim anaPencere = Formlar.chat
+        Tikla(anaPencere.ayarlar)
+        Dim yesil = Color.FromArgb(41, 197, 102)
+        Assert.That({anaPencere.market.IconColor, anaPencere.ayarlar.IconColor, anaPencere.sohbet.IconColor}, [Is].EqualTo({yesil, Color.Gainsboro, yesil}))
     End Sub
 
     <Test>
