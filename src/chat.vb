@@ -32,24 +32,24 @@ Public Class chat
     End Sub
 
     Private Sub Ayarlar_Click(sender As Object, e As EventArgs) Handles ayarlar.Click
-        market.IconColor = Color.FromArgb(41, 197, 102)
+        market.IconColor = butonrenkleri.renk1
         ayarlar.IconColor = Color.Gainsboro
-        sohbet.IconColor = Color.FromArgb(41, 197, 102)
+        sohbet.IconColor = butonrenkleri.renk1
 
         OpenChildForm(New ayarlarmenu())
     End Sub
 
     Private Sub Market_Click(sender As Object, e As EventArgs) Handles market.Click
         market.IconColor = Color.Gainsboro
-        ayarlar.IconColor = Color.FromArgb(41, 197, 102)
-        sohbet.IconColor = Color.FromArgb(41, 197, 102)
+        ayarlar.IconColor = butonrenkleri.renk1
+        sohbet.IconColor = butonrenkleri.renk1
 
         OpenChildForm(New marketmenu())
     End Sub
 
     Private Sub Sohbet_Click(sender As Object, e As EventArgs)
-        market.IconColor = Color.FromArgb(41, 197, 102)
-        ayarlar.IconColor = Color.FromArgb(41, 197, 102)
+        market.IconColor = butonrenkleri.renk1
+        ayarlar.IconColor = butonrenkleri.renk1
         sohbet.IconColor = Color.Gainsboro
 
         OpenChildForm(New sohbetmenu())
@@ -60,14 +60,14 @@ Public Class chat
     ''' </summary>
     Private Sub IconPictureBox1_Click(sender As Object, e As EventArgs) Handles ıconPictureBox1.Click
         ıconPictureBox1.IconColor = Color.Gainsboro
-        ıconPictureBox2.IconColor = Color.FromArgb(41, 197, 102)
-        sohbet.IconColor = Color.FromArgb(41, 197, 102)
+        ıconPictureBox2.IconColor = butonrenkleri.renk1
+        sohbet.IconColor = butonrenkleri.renk1
         OpenChildForm(New marketmenu())
     End Sub
 
     Private Sub Sohbet_Click_1(sender As Object, e As EventArgs) Handles sohbet.Click
-        ıconPictureBox1.IconColor = Color.FromArgb(41, 197, 102)
-        ıconPictureBox2.IconColor = Color.FromArgb(41, 197, 102)
+        ıconPictureBox1.IconColor = butonrenkleri.renk1
+        ıconPictureBox2.IconColor = butonrenkleri.renk1
         sohbet.IconColor = Color.Gainsboro
 
         OpenChildForm(New sohbetmenu())
@@ -75,8 +75,8 @@ Public Class chat
 
     Private Sub IconPictureBox2_Click(sender As Object, e As EventArgs) Handles ıconPictureBox2.Click
         ıconPictureBox2.IconColor = Color.Gainsboro
-        ıconPictureBox1.IconColor = Color.FromArgb(41, 197, 102)
-        sohbet.IconColor = Color.FromArgb(41, 197, 102)
+        ıconPictureBox1.IconColor = butonrenkleri.renk1
+        sohbet.IconColor = butonrenkleri.renk1
 
         OpenChildForm(New ayarlarmenu())
     End Sub

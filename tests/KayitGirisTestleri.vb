@@ -43,8 +43,7 @@ Public Class KayitGirisTestleri
         ' The ayarlar icon turns Gainsboro and the other two go back to the accent green.
         Dim anaPencere = Formlar.chat
         Tikla(anaPencere.ayarlar)
-        Dim yesil = Color.FromArgb(41, 197, 102)
-        Assert.That({anaPencere.market.IconColor, anaPencere.ayarlar.IconColor, anaPencere.sohbet.IconColor}, [Is].EqualTo({yesil, Color.Gainsboro, yesil}))
+        Assert.That({anaPencere.market.IconColor, anaPencere.ayarlar.IconColor, anaPencere.sohbet.IconColor}, [Is].EqualTo({butonrenkleri.renk1, Color.Gainsboro, butonrenkleri.renk1}))
     End Sub
 
     <Test>

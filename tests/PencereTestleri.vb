@@ -4,7 +4,7 @@ Imports KisCord_Chat_Application.My
 Public Class PencereTestleri
     Inherits FormTesti
 
-    Private Shared ReadOnly Yesil As Color = Color.FromArgb(41, 197, 102)
+    Private Shared ReadOnly Yesil As Color = butonrenkleri.renk1
 
     ''' <summary>
     ''' Runs the program's own entry point and the action once its window is up. False where the
